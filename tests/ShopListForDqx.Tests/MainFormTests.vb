@@ -13,4 +13,31 @@ Public Class MainFormTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub CalcMergesSharedMaterialsSkipsCountZeroAndTotals()
+        SeedFiles()
+        Dim main As frmMain = Shown(New frmMain)
+        main.cmbRecipe1.SelectedItem = "剣" : main.numAmount1.Value = 2
+        main.cmbRecipe2.SelectedItem = "盾" : main.numAmount2.Value = 1
+        main.cmbRecipe3.SelectedItem = "剣"
+
+        main.btnCalc.PerformClick()
+
+        Dim rows = CType(main.gridResult.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray.Skip(1)))
+        Assert.Equal({"銅,店売り,10,6,60", "鉄,バザー,25,4,100", "木材,その他,5,4,20"}, rows)
+        Assert.Equal("180", main.txtTotal.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ClearButtonEmptiesItsRow()
+        SeedFiles()
+        Dim main As frmMain = Shown(New frmMain)
+        main.cmbRecipe4.SelectedItem = "盾" : main.numAmount4.Value = 3
+
+        main.btnClear4.PerformClick()
+
+        Assert.Equal(-1, main.cmbRecipe4.SelectedIndex)
+        Assert.Equal(0D, main.numAmount4.Value)
+    End Sub
+
 End Class
