@@ -40,4 +40,33 @@ Public Class MainFormTests
         Assert.Equal(0D, main.numAmount4.Value)
     End Sub
 
+    <Fact>
+    Public Sub WindowBoundsAreKeptInSettingsAndReopened()
+        Dim main As frmMain = Shown(New frmMain)
+        main.Bounds = New Rectangle(130, 90, 640, 520)
+
+        main.Close()
+
+        Assert.Equal({New Size(640, 520).ToString, New Point(130, 90).ToString, "False"}, {My.Settings.Size.ToString, My.Settings.Location.ToString, My.Settings.Maximized.ToString})
+        main = Shown(New frmMain)
+        Assert.Equal(New Rectangle(130, 90, 640, 520), main.Bounds)
+    End Sub
+
+    <Fact>
+    Public Sub VersionMenuShowsTheAssemblyVersionAndOkCloses()
+        Dim main As frmMain = Shown(New frmMain)
+        Dim ver As frmVer = Nothing
+        Dim text As String = Nothing
+        OnDialog(Sub(dlg)
+                     ver = CType(dlg, frmVer)
+                     text = ver.lblVersion.Text
+                     ver.btnOK.PerformClick()
+                 End Sub)
+
+        main.menuVer.PerformClick()
+
+        Assert.Equal("Version " & GetType(frmVer).Assembly.GetName.Version.ToString, text)
+        Assert.False(ver.Visible)
+    End Sub
+
 End Class
