@@ -69,4 +69,11 @@ Public Class MainFormTests
         Assert.False(ver.Visible)
     End Sub
 
+    <Fact>
+    Public Sub HelpFileIsACompiledHelpBesideTheProgram()
+        Dim path As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(frmMain).Assembly.CodeBase).LocalPath), "ShpLstDqx.chm")
+
+        Assert.Equal("ITSF", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(path), 0, 4))
+    End Sub
+
 End Class
