@@ -134,7 +134,7 @@ Public Class frmItem
 
         gridItem.ClearSelection()
         gridItem.Rows(idx2).Selected = True
-        gridItem.CurrentCell = gridItem(2, idx2)
+        gridItem.CurrentCell = gridItem(0, idx2)
         gridItem.Refresh()
         Dirty = True
     End Sub

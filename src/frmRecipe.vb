@@ -185,7 +185,12 @@ Public Class frmRecipe
         Dim idx As Integer = gridRecipe.SelectedRows(0).Index
         Dim UpDate As DataRow = dt.Rows(idx)
         UpDate("RecipeName") = txtRecipeName.Text.Trim
-        ' A slot with no selection leaves that slot's existing values in the row untouched.
+        ' A slot with no selection is emptied (DBNull), as btnAdd_Click leaves it.
+        For i As Integer = 1 To 5
+            UpDate("ItemID" & i.ToString) = DBNull.Value
+            UpDate("ItemName" & i.ToString) = DBNull.Value
+            UpDate("Amount" & i.ToString) = DBNull.Value
+        Next
         If cmbItem1.SelectedIndex > -1 Then
             UpDate("ItemID1") = GetItemIDFromName(cmbItem1.SelectedItem.ToString)
             UpDate("ItemName1") = cmbItem1.SelectedItem.ToString

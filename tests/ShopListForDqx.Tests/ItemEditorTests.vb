@@ -59,6 +59,18 @@ Public Class ItemEditorTests
         Assert.Null(ItemData)
     End Sub
 
+    <Fact>
+    Public Sub MoveMakesTheMovedNameTheCurrentCell()
+        Dim f As frmItem = Shown(New frmItem)
+        Add(f, "銅", 10, f.rdoShop)
+        Add(f, "鉄", 25, f.rdoShop)
+        f.gridItem.CurrentCell = f.gridItem(0, 1)
+
+        f.btnUp.PerformClick()
+
+        Assert.Equal("鉄", f.gridItem.CurrentCell.Value)
+    End Sub
+
     Private Shared Sub Add(ByVal f As frmItem, ByVal name As String, ByVal per As Integer, ByVal shop As RadioButton)
         f.txtItemName.Text = name
         f.numPer.Value = per

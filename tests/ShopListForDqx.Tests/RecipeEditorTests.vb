@@ -100,4 +100,24 @@ Public Class RecipeEditorTests
         Assert.Equal(2, f.gridRecipe.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub UpdateEmptiesAClearedSlotAndTheCalculationLeavesItOut()
+        SeedFiles()
+        Dim main As frmMain = Shown(New frmMain)
+        OnDialog(Sub(dlg)
+                     Dim f As frmRecipe = CType(dlg, frmRecipe)
+                     f.gridRecipe.CurrentCell = f.gridRecipe(0, 0)
+                     f.btnClear2.PerformClick()
+                     f.btnEdit.PerformClick()
+                     f.btnOK.PerformClick()
+                 End Sub)
+
+        main.btnRecipe.PerformClick()
+
+        Assert.Equal("1,3,,", String.Join(",", {"ItemID1", "Amount1", "ItemID2", "Amount2"}.Select(Function(c) RecipeData.Rows(0)(c).ToString)))
+        main.cmbRecipe1.SelectedItem = "剣" : main.numAmount1.Value = 1
+        main.btnCalc.PerformClick()
+        Assert.Equal("30", main.txtTotal.Text)
+    End Sub
+
 End Class
