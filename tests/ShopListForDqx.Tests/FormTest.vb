@@ -1,5 +1,5 @@
-' Test helpers: each test starts from a program folder with no data files, and acts on the modal
-' windows (dialogs, message boxes) that the program opens.
+' Test helpers: each test starts from a program folder with no data files and leaves none behind,
+' and acts on the modal windows (dialogs, message boxes) that the program opens.
 
 ' Parallel form tests crash in fontconfig under Mono.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -11,9 +11,7 @@ Public MustInherit Class FormTest
     Protected LastMessage As String
 
     Protected Sub New()
-        For Each name As String In {"ItemData.xml", "RecipeData.xml"}
-            IO.File.Delete(IO.Path.Combine(Application.StartupPath, name))
-        Next
+        DeleteDataFiles()
         RecipeData = Nothing
         ItemData = Nothing
     End Sub
@@ -21,6 +19,13 @@ Public MustInherit Class FormTest
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
             f.Dispose()
+        Next
+        DeleteDataFiles()
+    End Sub
+
+    Private Shared Sub DeleteDataFiles()
+        For Each name As String In {"ItemData.xml", "RecipeData.xml"}
+            IO.File.Delete(IO.Path.Combine(Application.StartupPath, name))
         Next
     End Sub
 
