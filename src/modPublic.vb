@@ -54,12 +54,7 @@ Module modPublic
     ''' </summary>
     Public Function GetItemIDFromName(ByVal ItemName As String) As String
 
-        For Each dr As DataRow In ItemData.Rows
-            If dr("ItemName").ToString = ItemName Then
-                Return dr("Id").ToString
-            End If
-        Next
-        Return ""
+        Return FindItemValue("ItemName", ItemName, "Id")
 
     End Function
 
@@ -69,12 +64,22 @@ Module modPublic
     ''' <remarks>該当がなければ""が返る</remarks>
     Public Function GetItemNameFromID(ByVal ItemID As String) As String
 
+        Return FindItemValue("Id", ItemID, "ItemName")
+
+    End Function
+
+    ''' <summary>
+    ''' KeyColumnがKeyである素材のResultColumnの値を取得
+    ''' </summary>
+    ''' <remarks>該当がなければ""が返る</remarks>
+    Private Function FindItemValue(ByVal KeyColumn As String, ByVal Key As String, ByVal ResultColumn As String) As String
+
         If ItemData Is Nothing Then
             Return ""
         End If
         For Each dr As DataRow In ItemData.Rows
-            If dr("Id").ToString = ItemID Then
-                Return dr("ItemName").ToString
+            If dr(KeyColumn).ToString = Key Then
+                Return dr(ResultColumn).ToString
             End If
         Next
         Return ""
