@@ -144,7 +144,10 @@ Public Class frmItem
         ' Table rows are looked up by grid position, so the delete is committed at once. A row
         ' left in the Deleted state would stay in Rows, shifting table indexes away from grid
         ' indexes and making GetMaxID fail on it.
-        dtItem.Rows(gridItem.SelectedRows(0).Index).Delete()
+        Dim idx As Integer = gridItem.SelectedRows(0).Index
+        ' With no current cell, the grid reads no cells of the row while it is removed.
+        gridItem.CurrentCell = Nothing
+        dtItem.Rows(idx).Delete()
         dtItem.AcceptChanges()
         gridItem.DataSource = dtItem
         Dirty = True

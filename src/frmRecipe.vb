@@ -288,7 +288,10 @@ Public Class frmRecipe
 
         '--- 選択行を削除
         Dim dt As DataTable = DirectCast(gridRecipe.DataSource, DataTable)
-        dt.Rows(gridRecipe.SelectedRows(0).Index).Delete()
+        Dim idx As Integer = gridRecipe.SelectedRows(0).Index
+        ' With no current cell, the grid reads no cells of the row while it is removed.
+        gridRecipe.CurrentCell = Nothing
+        dt.Rows(idx).Delete()
         gridRecipe.DataSource = dt
 
         Dirty = True

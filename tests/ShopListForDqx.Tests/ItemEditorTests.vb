@@ -13,7 +13,7 @@ Public Class ItemEditorTests
                      f.numPer.Value = 30 : f.rdoBazar.Checked = True
                      f.btnEdit.PerformClick()
                      f.btnUp.PerformClick()
-                     f.gridItem.CurrentCell = f.gridItem(0, 2)
+                     f.gridItem.CurrentCell = f.gridItem(0, 1)
                      f.btnDelete.PerformClick()
                      f.btnApply.PerformClick()
                      f.btnOK.PerformClick()
@@ -22,7 +22,7 @@ Public Class ItemEditorTests
         main.btnPrice.PerformClick()
 
         For Each saved As DataTable In {ItemData, LoadXMLData(DATATYPE.ITEM_DATA)}
-            Assert.Equal({"2,1,鉄,30,バザー", "1,2,銅,10,店売り"}, saved.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
+            Assert.Equal({"2,1,鉄,30,バザー", "3,3,木材,5,その他"}, saved.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
         Next
     End Sub
 

@@ -32,6 +32,8 @@ Public Class RecipeEditorTests
         Dim main As frmMain = Shown(New frmMain)
         OnDialog(Sub(dlg)
                      Dim f As frmRecipe = CType(dlg, frmRecipe)
+                     f.txtRecipeName.Text = "槍"
+                     f.btnAdd.PerformClick()
                      f.gridRecipe.CurrentCell = f.gridRecipe(0, 1)
                      f.btnUp.PerformClick()
                      f.gridRecipe.CurrentCell = f.gridRecipe(0, 1)
@@ -41,7 +43,7 @@ Public Class RecipeEditorTests
 
         main.btnRecipe.PerformClick()
 
-        Assert.Equal({"盾"}, main.cmbRecipe1.Items.Cast(Of String))
+        Assert.Equal({"盾", "槍"}, main.cmbRecipe1.Items.Cast(Of String))
         Assert.Equal("盾,2,1,2,2,3,4", String.Join(",", LoadXMLData(DATATYPE.RECIPE_DATA).Rows(0).ItemArray.Take(7)))
     End Sub
 
