@@ -155,9 +155,13 @@ Public Class frmItem
 
     Private Sub btnOK_Click(sender As System.Object, e As System.EventArgs) Handles btnOK.Click, btnApply.Click
         Dim dtItem As DataTable = gridItem.DataSource
-        SaveXMLData(dtItem, DATATYPE.ITEM_DATA)
-        ' A copy again, so later edits in this dialog don't reach ItemData until the next save.
-        ItemData = dtItem.Copy
+        ' With no material added yet the grid has no table, and there is nothing to save.
+        If dtItem IsNot Nothing Then
+            SaveXMLData(dtItem, DATATYPE.ITEM_DATA)
+            ' A copy again, so later edits in this dialog don't reach ItemData until the next save.
+            ItemData = dtItem.Copy
+            Dirty = False
+        End If
         If sender.Equals(btnOK) Then
             Me.Close()
         End If

@@ -1,7 +1,7 @@
 Public Class frmRecipe
 
     ''' <summary>
-    ''' Dirty is True once the grid's table has been changed in this form.
+    ''' Dirty is True once the grid's table has been changed in this form since the last save.
     ''' </summary>
     Private Dirty As Boolean = False
 
@@ -329,19 +329,23 @@ Public Class frmRecipe
 
         '--- 素材名の列を除いた内容を保存する
         Dim dt As DataTable = DirectCast(gridRecipe.DataSource, DataTable)
-        ' Removing the name columns from a copy leaves the grid's bound table unchanged. Only IDs
-        ' are saved, and names are rebuilt from the IDs when the form loads.
-        Dim dtSave As DataTable = dt.Copy
-        dtSave.Columns.Remove("ItemName1")
-        dtSave.Columns.Remove("ItemName2")
-        dtSave.Columns.Remove("ItemName3")
-        dtSave.Columns.Remove("ItemName4")
-        dtSave.Columns.Remove("ItemName5")
+        ' With no recipe added yet the grid has no table, and there is nothing to save.
+        If Not dt Is Nothing Then
+            ' Removing the name columns from a copy leaves the grid's bound table unchanged. Only IDs
+            ' are saved, and names are rebuilt from the IDs when the form loads.
+            Dim dtSave As DataTable = dt.Copy
+            dtSave.Columns.Remove("ItemName1")
+            dtSave.Columns.Remove("ItemName2")
+            dtSave.Columns.Remove("ItemName3")
+            dtSave.Columns.Remove("ItemName4")
+            dtSave.Columns.Remove("ItemName5")
 
-        Call SaveXMLData(dtSave, DATATYPE.RECIPE_DATA)
-        ' RecipeData receives the table without name columns. This is the shape DispRecipeData
-        ' expects.
-        RecipeData = dtSave.Copy
+            Call SaveXMLData(dtSave, DATATYPE.RECIPE_DATA)
+            ' RecipeData receives the table without name columns. This is the shape DispRecipeData
+            ' expects.
+            RecipeData = dtSave.Copy
+            Dirty = False
+        End If
 
         '--- OKボタンが押された場合に閉じる
         If sender.Equals(btnOK) Then
@@ -355,8 +359,8 @@ Public Class frmRecipe
     ''' </summary>
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
 
-        ' Add, edit, move and delete set Dirty. Saving does not clear it, so Cancel after Apply
-        ' still asks before closing.
+        ' Add, edit, move and delete set Dirty, and saving clears it, so Cancel right after Apply
+        ' closes without asking.
         If Dirty = True Then
             '--- 変更は保存せずに破棄する旨の確認メッセージを表示
             Select Case MsgBox("変更が保存されずに破棄されますがよろしいですか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, "確認")

@@ -60,6 +60,16 @@ Public Class ItemEditorTests
     End Sub
 
     <Fact>
+    Public Sub OkWithNoMaterialsCloses()
+        Dim f As frmItem = Shown(New frmItem)
+
+        f.btnOK.PerformClick()
+
+        Assert.True(f.IsDisposed)
+        Assert.Null(ItemData)
+    End Sub
+
+    <Fact>
     Public Sub MoveMakesTheMovedNameTheCurrentCell()
         Dim f As frmItem = Shown(New frmItem)
         Add(f, "銅", 10, f.rdoShop)

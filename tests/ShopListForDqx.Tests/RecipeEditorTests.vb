@@ -66,6 +66,16 @@ Public Class RecipeEditorTests
     End Sub
 
     <Fact>
+    Public Sub OkWithNoRecipesCloses()
+        Dim f As frmRecipe = Shown(New frmRecipe)
+
+        f.btnOK.PerformClick()
+
+        Assert.True(f.IsDisposed)
+        Assert.Null(RecipeData)
+    End Sub
+
+    <Fact>
     Public Sub ReopenedEditorShowsMaterialNames()
         SeedFiles()
         RecipeData = LoadXMLData(DATATYPE.RECIPE_DATA)
