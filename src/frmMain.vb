@@ -164,7 +164,7 @@ Public Class frmMain
     For i = 0 To 4
       ' A row with no recipe chosen or a count of 0 is skipped.
       If s(i).SelectedIndex > -1 AndAlso n(i).Value > 0 Then
-        dRow = RecipeData.Select("RecipeName = '" & s(i).SelectedItem.ToString & "'")
+        dRow = RecipeData.Select("RecipeName = '" & s(i).SelectedItem.ToString.Replace("'", "''") & "'")
         For j = 1 To 5
           ' A recipe has up to five material slots, ItemID1 to ItemID5 with matching Amount1 to
           ' Amount5. An empty slot is skipped.
@@ -172,6 +172,9 @@ Public Class frmMain
 
             dRowsm = ItemData.Select("ID = '" & dRow(0).Item("ItemID" & j.ToString).ToString & "'")
             dRows = dt.Select("ItemID = '" & dRow(0).Item("ItemID" & j.ToString).ToString & "'")
+            ' A material deleted since the recipe was saved is left out, as the recipe editor shows
+            ' its slot empty.
+            If dRowsm.Count = 0 Then Continue For
 
             ' A material used by more than one recipe gets one row. Price is recomputed from the
             ' new Amount, but total only gets the added part. Example: Per 10, Amount 3 per craft,

@@ -29,6 +29,24 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub CalcLeavesOutAMaterialDeletedSince()
+        SeedFiles()
+        Dim main As frmMain = Shown(New frmMain)
+        OnDialog(Sub(dlg)
+                     Dim f As frmItem = CType(dlg, frmItem)
+                     f.gridItem.CurrentCell = f.gridItem(0, 0)
+                     f.btnDelete.PerformClick()
+                     f.btnOK.PerformClick()
+                 End Sub)
+        main.btnPrice.PerformClick()
+        main.cmbRecipe1.SelectedItem = "剣" : main.numAmount1.Value = 1
+
+        main.btnCalc.PerformClick()
+
+        Assert.Equal("25", main.txtTotal.Text)
+    End Sub
+
+    <Fact>
     Public Sub ClearButtonEmptiesItsRow()
         SeedFiles()
         Dim main As frmMain = Shown(New frmMain)
