@@ -171,10 +171,10 @@ Public Class frmMain
           If Not dRow(0).Item("ItemID" & j.ToString) Is Nothing AndAlso Not dRow(0).Item("ItemID" & j.ToString).ToString = "" Then
 
             dRowsm = ItemData.Select("ID = '" & dRow(0).Item("ItemID" & j.ToString).ToString & "'")
-            dRows = dt.Select("ItemID = '" & dRow(0).Item("ItemID" & j.ToString).ToString & "'")
             ' A material deleted since the recipe was saved is left out, as the recipe editor shows
             ' its slot empty.
             If dRowsm.Count = 0 Then Continue For
+            dRows = dt.Select("ItemID = '" & dRow(0).Item("ItemID" & j.ToString).ToString & "'")
 
             ' A material used by more than one recipe gets one row. Price is recomputed from the
             ' new Amount, but total only gets the added part. Example: Per 10, Amount 3 per craft,
