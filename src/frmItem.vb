@@ -4,8 +4,8 @@ Public Class frmItem
 
     Private Sub frmItem_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         If gridItem.DataSource IsNot Nothing Then
-            Dim dtChara As DataTable = gridItem.DataSource
-            dtChara.Clear()
+            Dim dtItem As DataTable = gridItem.DataSource
+            dtItem.Clear()
         End If
 
         If ItemData IsNot Nothing Then
