@@ -130,13 +130,13 @@ Public Class frmMain
   '---[計算処理]---
   Private Sub CalcExec()
 
-    Dim s() As ComboBox
-    Dim n() As NumericUpDown
+    Dim cmbRecipes() As ComboBox
+    Dim numAmounts() As NumericUpDown
     Dim dt As DataTable
-    Dim dRow() As DataRow
-    Dim dRows() As DataRow
-    Dim dRowm As DataRow
-    Dim dRowsm() As DataRow
+    Dim dRowsRecipe() As DataRow
+    Dim dRowsResult() As DataRow
+    Dim dRowResult As DataRow
+    Dim dRowsItem() As DataRow
     Dim i As Integer
     Dim j As Integer
     Dim total As Integer = 0
@@ -158,41 +158,41 @@ Public Class frmMain
       End With
     End If
 
-    s = {cmbRecipe1, cmbRecipe2, cmbRecipe3, cmbRecipe4, cmbRecipe5}
-    n = {numAmount1, numAmount2, numAmount3, numAmount4, numAmount5}
+    cmbRecipes = {cmbRecipe1, cmbRecipe2, cmbRecipe3, cmbRecipe4, cmbRecipe5}
+    numAmounts = {numAmount1, numAmount2, numAmount3, numAmount4, numAmount5}
 
     For i = 0 To 4
       ' A row with no recipe chosen or a count of 0 is skipped.
-      If s(i).SelectedIndex > -1 AndAlso n(i).Value > 0 Then
-        dRow = RecipeData.Select("RecipeName = '" & s(i).SelectedItem.ToString.Replace("'", "''") & "'")
+      If cmbRecipes(i).SelectedIndex > -1 AndAlso numAmounts(i).Value > 0 Then
+        dRowsRecipe = RecipeData.Select("RecipeName = '" & cmbRecipes(i).SelectedItem.ToString.Replace("'", "''") & "'")
         For j = 1 To 5
           ' A recipe has up to five material slots, ItemID1 to ItemID5 with matching Amount1 to
           ' Amount5. An empty slot is skipped.
-          If Not dRow(0).Item("ItemID" & j.ToString) Is Nothing AndAlso Not dRow(0).Item("ItemID" & j.ToString).ToString = "" Then
+          If Not dRowsRecipe(0).Item("ItemID" & j.ToString) Is Nothing AndAlso Not dRowsRecipe(0).Item("ItemID" & j.ToString).ToString = "" Then
 
-            dRowsm = ItemData.Select("ID = '" & dRow(0).Item("ItemID" & j.ToString).ToString & "'")
+            dRowsItem = ItemData.Select("ID = '" & dRowsRecipe(0).Item("ItemID" & j.ToString).ToString & "'")
             ' A material deleted since the recipe was saved is left out, as the recipe editor shows
             ' its slot empty.
-            If dRowsm.Count = 0 Then Continue For
-            dRows = dt.Select("ItemID = '" & dRow(0).Item("ItemID" & j.ToString).ToString & "'")
+            If dRowsItem.Count = 0 Then Continue For
+            dRowsResult = dt.Select("ItemID = '" & dRowsRecipe(0).Item("ItemID" & j.ToString).ToString & "'")
 
             ' A material used by more than one recipe gets one row. Price is recomputed from the
             ' new Amount, but total only gets the added part. Example: Per 10, Amount 3 per craft,
             ' count 2 adds 60.
-            If dRows.Count > 0 Then
-              dRows(0).Item("Amount") += Integer.Parse(dRow(0).Item("Amount" & j.ToString).ToString) * n(i).Value
-              dRows(0).Item("Price") = dRows(0).Item("Per") * dRows(0).Item("Amount")
-              total += dRows(0).Item("Per") * dRow(0).Item("Amount" & j.ToString) * n(i).Value
+            If dRowsResult.Count > 0 Then
+              dRowsResult(0).Item("Amount") += Integer.Parse(dRowsRecipe(0).Item("Amount" & j.ToString).ToString) * numAmounts(i).Value
+              dRowsResult(0).Item("Price") = dRowsResult(0).Item("Per") * dRowsResult(0).Item("Amount")
+              total += dRowsResult(0).Item("Per") * dRowsRecipe(0).Item("Amount" & j.ToString) * numAmounts(i).Value
             Else
-              dRowm = dt.NewRow
-              dRowm.Item("ItemID") = dRowsm(0).Item("ID").ToString
-              dRowm.Item("ItemName") = dRowsm(0).Item("ItemName").ToString
-              dRowm.Item("Shop") = dRowsm(0).Item("Shop").ToString
-              dRowm.Item("Per") = Integer.Parse(dRowsm(0).Item("Per").ToString)
-              dRowm.Item("Amount") = Integer.Parse(dRow(0).Item("Amount" & j.ToString).ToString) * n(i).Value
-              dRowm.Item("Price") = dRowm.Item("Per") * dRowm.Item("Amount")
-              dt.Rows.Add(dRowm)
-              total = total + Integer.Parse(CStr(dRowm.Item("Price")))
+              dRowResult = dt.NewRow
+              dRowResult.Item("ItemID") = dRowsItem(0).Item("ID").ToString
+              dRowResult.Item("ItemName") = dRowsItem(0).Item("ItemName").ToString
+              dRowResult.Item("Shop") = dRowsItem(0).Item("Shop").ToString
+              dRowResult.Item("Per") = Integer.Parse(dRowsItem(0).Item("Per").ToString)
+              dRowResult.Item("Amount") = Integer.Parse(dRowsRecipe(0).Item("Amount" & j.ToString).ToString) * numAmounts(i).Value
+              dRowResult.Item("Price") = dRowResult.Item("Per") * dRowResult.Item("Amount")
+              dt.Rows.Add(dRowResult)
+              total += dRowResult.Item("Price")
             End If
           End If
         Next
